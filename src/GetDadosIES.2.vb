@@ -3,10 +3,10 @@ Partial Public Class GetDadosIES
   ''' <summary>
   ''' Marks one explanatory note as present and stores its text, chosen by the note code in
   ''' KeyDecl. Codes not listed below are ignored and leave the record unchanged. A Nothing
-  ''' KeyDecl or Valor throws, as does calling this before m_IES is assigned.
+  ''' KeyDecl or Valor throws. The note is stored in m_AnexoA, the annex PutValorA fills.
   ''' </summary>
   Private Function PutTextoA(ByVal KeyDecl As String, ByVal Valor As String) As Boolean
-    With m_IES.Item
+    With m_AnexoA
       ' Codes match regardless of case, so "a0501n01" selects the same note as "A0501N01".
       Select Case KeyDecl.ToUpper
         Case "A0501N01"

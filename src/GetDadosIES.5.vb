@@ -432,4 +432,48 @@ Partial Public Class GetDadosIES
         Return bResultado
     End Function
 
+    ' The members PutValorASNC can fill, by field code, each with its Specified flag (Nothing if it
+    ' has none). Built by the first call and shared by every instance.
+    Private Shared m_CamposASNC As Dictionary(Of String, PropertyInfo())
+
+    ''' <summary>
+    ''' Stores one annex A amount in the member of m_AnexoASNC that sCampo names, and marks it
+    ''' specified. A code beginning with Q is the member's own name (Q05A0505Aindicador); any other
+    ''' is its element name from the A-code on, without hyphens or a trailing "-soma", so
+    ''' "Q04B-A5212-3" is "A52123" and "Q05A-0505A-A5431-2-soma" is "A54312". Codes match without
+    ''' regard to case, and a code that names no member is ignored. The amount is converted to the
+    ''' member's type, so a Boolean member is True for any non-zero amount. A zero amount leaves the
+    ''' member unset, except a Boolean one, which is set either way.
+    ''' </summary>
+    Private Sub PutValorASNC(ByVal sCampo As String, ByVal nValor As Decimal)
+        Dim oCampo() As PropertyInfo = Nothing
+
+        If m_CamposASNC Is Nothing Then
+            Dim oLista As New Dictionary(Of String, PropertyInfo())(StringComparer.OrdinalIgnoreCase)
+            For Each oProp As PropertyInfo In GetType(AnexoASNCType).GetProperties()
+                ' Only numbers and Booleans are set from here; texts, dates, bytes and lists are not.
+                Select Case Type.GetTypeCode(oProp.PropertyType)
+                    Case TypeCode.Boolean, TypeCode.SByte, TypeCode.Int32, TypeCode.Int64, TypeCode.Decimal
+                        Dim oElem As XmlElementAttribute = Attribute.GetCustomAttribute(oProp, GetType(XmlElementAttribute))
+                        If oElem IsNot Nothing Then
+                            oCampo = {oProp, GetType(AnexoASNCType).GetProperty(oProp.Name & "Specified")}
+                            oLista(oProp.Name) = oCampo
+                            Dim oCodigo As Match = Regex.Match(oElem.ElementName, "(?:^|-)(A\d.*?)(?:-soma)?$")
+                            If oCodigo.Success Then
+                                oLista(oCodigo.Groups(1).Value.Replace("-", "")) = oCampo
+                            End If
+                        End If
+                End Select
+            Next
+            m_CamposASNC = oLista
+        End If
+
+        If m_CamposASNC.TryGetValue(sCampo, oCampo) AndAlso (nValor <> 0 OrElse oCampo(0).PropertyType Is GetType(Boolean)) Then
+            oCampo(0).SetValue(m_AnexoASNC, Convert.ChangeType(nValor, oCampo(0).PropertyType), Nothing)
+            If oCampo(1) IsNot Nothing Then
+                oCampo(1).SetValue(m_AnexoASNC, True, Nothing)
+            End If
+        End If
+    End Sub
+
 End Class
