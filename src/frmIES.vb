@@ -55,7 +55,7 @@ Public Class frmIES
         m_IES = New IESDA
         m_Dados = New GetDadosIES(sConnection, tpConn, CodIES, m_IES)
         With m_Dados
-            If .GetDadosEmpresa Then
+            If .Activa AndAlso .GetDadosEmpresa Then
                 ' Preencher form...
                 LblEmpresa.Text = .Empresa
                 lblNIF.Text = m_IES.nif
@@ -411,6 +411,31 @@ Public Class frmIES
     Private Sub BackWork_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackWork.DoWork
         Call WriteXML(lblFile.Text, m_IES)
 
+    End Sub
+
+    Private Sub BackWork_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Timer1.Enabled = False
+        If m_Result Then
+            'ajustar ficheiro de temporário para ficheiro destino...
+            m_Result = ConverteFicheiro(Application.StartupPath & "\Tmp.txt", Me.lblFile.Text, m_Message)
+        End If
+        Try
+            File.Delete(Application.StartupPath & "\Tmp.txt")
+        Catch ex As Exception
+            m_Result = False
+            m_Message = "ERRO AO ELIMINAR FICHEIRO DE APOIO"
+        End Try
+        BarraP.Visible = False
+        lblMSG.TextAlign = ContentAlignment.MiddleLeft
+        If Not m_Result Then
+            lblMSG.Text = m_Message
+            lblMSG.BackColor = Color.Red
+            lblMSG.ForeColor = Color.White
+            MsgBox(m_Message)
+        Else
+            lblMSG.Text = "Ficheiro criado com sucesso."
+        End If
+        btnExit.Enabled = True
     End Sub
 
     ''' <summary>
