@@ -248,7 +248,7 @@ Public Class frmIES
             MsgErro = ""
             Linha = ""
             Dim readFile As FileStream = New FileStream(sOrigem, FileMode.Open, FileAccess.Read, FileShare.Read)
-            Dim srOri As StreamReader = New StreamReader(readFile)
+            Dim srOri As StreamReader = New StreamReader(readFile, Encoding.Default)
             ' Code page 28591 is ISO-8859-1, so the destination file is written in Latin-1
             ' whatever the temp file used.
             fp = New StreamWriter(sDestino, False, Encoding.GetEncoding(28591))
