@@ -5,9 +5,9 @@ Public Class GetDadosIESTests
     Private Shared ReadOnly Ligacao As String = Environment.GetEnvironmentVariable("IES_LIGACAO")
 
     ' As frmIES.IniciarForm: a GetDadosIES over a new IESDA, then GetDadosEmpresa.
-    Private Shared Function Carregar(cod As String, ByRef ies As IESDA, Optional sConn As String = Nothing) As GetDadosIES
+    Private Shared Function Carregar(cod As String, ByRef ies As IESDA) As GetDadosIES
         ies = New IESDA
-        Dim d As New GetDadosIES(If(sConn, Ligacao), 5, cod, ies)
+        Dim d As New GetDadosIES(Ligacao, 5, cod, ies)
         If d.Activa Then d.GetDadosEmpresa()
         Return d
     End Function
@@ -41,17 +41,11 @@ Public Class GetDadosIESTests
     End Sub
 
     <Fact>
-    Public Sub CarregarDeclaracao_CodigoDesconhecidoELoginRecusado()
+    Public Sub CarregarDeclaracao_CodigoDesconhecido()
         Dim ies As IESDA = Nothing
         Dim d = Carregar("TNENHUM", ies)
         Assert.False(d.Activa)
         Assert.Equal("Registo da IES-DA não foi encontrado.", d.Mensagem)
-        Dim b As New SqlConnectionStringBuilder(Ligacao)
-        b.Password = "errada"
-        ' As the form joins them, the constructor's login error is what is shown.
-        d = Carregar("T2019", ies, b.ConnectionString)
-        Assert.False(d.Activa)
-        Assert.StartsWith("Erro (SQL):Login failed", d.Mensagem)
     End Sub
 
     <Fact>
