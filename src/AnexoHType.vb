@@ -481,16 +481,16 @@ Public Class AnexoHType
     Private q030333opcaoFieldSpecified As Boolean
     
     ''' <summary>
-    ''' Both lists are declared as arrays of arrays of lines, and neither has a Specified flag.
+    ''' Both lists are declared as arrays of lines, and neither has a Specified flag.
     ''' Whether a list element is written depends only on whether its field is Nothing.
     ''' </summary>
-    Private q030334listaField()() As AnexoHTypeQ030334listaQ030334linha
+    Private q030334listaField() As AnexoHTypeQ030334listaQ030334linha
     
     ''' <summary>
     ''' This list is independent of the one above. Filling one does not touch the other, and
     ''' each stays Nothing until assigned.
     ''' </summary>
-    Private q04listaField()() As AnexoHTypeQ04listaQ04linha
+    Private q04listaField() As AnexoHTypeQ04listaQ04linha
     
     ''' <summary>
     ''' The two Q04 totals are written after the Q04 lines, because their properties are
@@ -2798,7 +2798,7 @@ Public Class AnexoHType
     ''' </summary>
     <System.Xml.Serialization.XmlArrayItemAttribute("Q03-033-4-linha", GetType(AnexoHTypeQ030334listaQ030334linha), IsNullable:=false),  _
      System.Xml.Serialization.XmlArrayAttribute("Q03-033-4-lista")>  _
-    Public Property Q030334lista() As AnexoHTypeQ030334listaQ030334linha()()
+    Public Property Q030334lista() As AnexoHTypeQ030334listaQ030334linha()
         Get
             ' Returns the stored array itself, so changing its entries changes this annex
             ' directly.
@@ -2819,7 +2819,7 @@ Public Class AnexoHType
     ''' </summary>
     <System.Xml.Serialization.XmlArrayAttribute("Q04-lista"),  _
      System.Xml.Serialization.XmlArrayItemAttribute("Q04-linha", GetType(AnexoHTypeQ04listaQ04linha), IsNullable:=false)>  _
-    Public Property Q04lista() As AnexoHTypeQ04listaQ04linha()()
+    Public Property Q04lista() As AnexoHTypeQ04listaQ04linha()
         Get
             ' Returns the stored array itself, not a copy.
             Return Me.q04listaField
