@@ -177,8 +177,8 @@ Partial Public Class GetDadosIES
         Dim sCampo As String
         ' Only fields starting with A or Q are read, in field-name order.
         Dim sSql As String = "SELECT M.*, R.NormaIES  FROM IESDA AS R  LEFT JOIN IESDA_V AS M ON R.IdIES = M.IdIES  WHERE R.CodIES = @CodIES AND M.AnexoIES = 'A' AND ( M.CampoIES like 'A%' or M.CampoIES like 'Q%' )  ORDER BY CampoIES "
-        ' This query takes no parameter. Only the first row's NormaIES is used.
-        Dim sSqlNorma As String = "SELECT R.NormaIES  FROM IESDA AS R "
+        ' This query reads the NormaIES of the declaration with the given CodIES.
+        Dim sSqlNorma As String = "SELECT R.NormaIES  FROM IESDA AS R  WHERE R.CodIES = @CodIES"
         Dim dr As SqlDataReader = Nothing
         cmd = m_Conn.CreateCommand()
         sCampo = ""
@@ -194,6 +194,7 @@ Partial Public Class GetDadosIES
                 .CommandType = CommandType.Text
                 .CommandTimeout = m_TpConn
                 .CommandText = sSqlNorma
+                .Parameters.AddWithValue("@CodIES", If(m_CodIES, String.Empty))
                 dr = .ExecuteReader()
             End With
             If dr.Read() Then
@@ -234,7 +235,8 @@ Partial Public Class GetDadosIES
                 .CommandType = CommandType.Text
                 .CommandTimeout = m_TpConn
                 .CommandText = sSql
-                ' The parameter is added only now, because the NormaIES query has none.
+                ' The parameter of the NormaIES query is cleared and added again for this query.
+                .Parameters.Clear()
                 .Parameters.AddWithValue("@CodIES", If(m_CodIES, String.Empty))
                 dr = .ExecuteReader()
             End With

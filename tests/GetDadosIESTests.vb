@@ -83,6 +83,10 @@ Public Class GetDadosIESTests
         Assert.Equal({"62010", "46190"}, a.Q05A05301Alista.Select(Function(l) l.Q05A05301ACAE1))
         Assert.Equal("Bases de preparação", a.Q05A0501Adivulgacao)
         Assert.Equal("Outras informações", a.Q06061AOutrasInformacoes)
+        ' The declaration's own NormaIES, 3: option 4, NC-ME.
+        Processar("T2018S", ies)
+        a = DirectCast(ies.Item, AnexoASNCType)
+        Assert.Equal({"NC-ME", "4"}, {a.id, CStr(a.Q02Aopcao)})
     End Sub
 
     <Fact>

@@ -1,9 +1,9 @@
--- Test data of tests/GetDadosIESTests.vb (IdIES 1-49, CodIES 'T...'). NormaIES is 1 on every row: the
--- program reads it from the table's first row.
+-- Test data of tests/GetDadosIESTests.vb (IdIES 1-49, CodIES 'T...'). NormaIES is 1 but on T2018S (3),
+-- which is not the table's first row.
 INSERT INTO IESDA (IdIES, CodIES, NomeEmpIES, AnoIES, NifEmpIES, DtIniIES, DtFimIES, RepFinIES, CAEEmpIES,
     VolNegEmpIES, CTAEmpIES, NEstabIES, DeclTipoIES, StEmpIES, StDtIES, NIFRespIES, NIFTocIES, NormaIES) VALUES
 (1, 'T2019', 'Teste SNC, Lda', '2019', '500 100 200', '2019-01-01', '2019-12-31', 3107, '62010', 2, '1', 3, 1, 0, NULL, '212 345 672', '234567899', 1),
-(2, 'T2018S', 'Teste Liquidacao, SA', '2018', '500100300', '2018-01-01', '2018-06-30', 3107, '47112', 1, '1', 1, 0, 2, '2018-06-30', '212345672', '234567899', 1),
+(2, 'T2018S', 'Teste Liquidacao, SA', '2018', '500100300', '2018-01-01', '2018-06-30', 3107, '47112', 1, '1', 1, 0, 2, '2018-06-30', '212345672', '234567899', 3),
 (3, 'T2008', 'Teste POC, Lda', '2008', '500100400', '2008-01-01', '2008-12-31', 3107, '47112', 1, '1', 1, 0, 0, NULL, '212345672', '234567899', 1),
 (4, 'T2006', 'Teste POC, Lda', '2006', '500100400', '2006-01-01', '2006-12-31', 3107, '47112', 1, '1', 1, 0, 0, NULL, '212345672', '234567899', 1),
 (5, 'T2008E', 'Teste Erro, Lda', '2008', '500100500', '2008-01-01', '2008-12-31', 3107, '47112', 1, '1', 1, 0, 0, NULL, '212345672', '234567899', 1);
