@@ -75,7 +75,7 @@ Public Class frmIES
 #End Region
 
 #Region "Procedimento de Geração..."
-    Private Sub Button1_Click_X(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnXML.Click
+    Private Sub btnXML_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnXML.Click
         'bloquear botões...
         btnXML.Enabled = False
         btnFile.Enabled = False
