@@ -10,29 +10,29 @@ Partial Public Class GetDadosIES
     Private Function PutValorA(ByVal KeyDecl As String, ByVal Valor As Decimal) As Boolean
         ' KeyDecl must not be Nothing and must be at least five characters long. ToUpper fails on
         ' Nothing. The Substring calls here and below throw ArgumentOutOfRangeException for
-        ' shorter keys: this one needs three characters, the next four, and keydeclr2 five.
-        Dim pref02 As String = KeyDecl.ToUpper.Substring(0, 3)
+        ' shorter keys: this one needs three characters, the next four, and prefixo5 five.
+        Dim prefixo3 As String = KeyDecl.ToUpper.Substring(0, 3)
         ' This four-character prefix only serves to exempt A148x and A149x from the A14 column-2
         ' rule in the year filter; for example "A14812" gives "A148".
-        Dim pref02_b As String = KeyDecl.ToUpper.Substring(0, 4)
+        Dim prefixo4 As String = KeyDecl.ToUpper.Substring(0, 4)
         ' Keys longer than six characters, such as the indicator keys, take their last two
         ' characters as suffix, so "A0540N40" gives "40". Six- and five-character keys take only
         ' the last one, so "A01013" gives "3" and "A0148" gives "8". The year and zero rules
         ' compare the suffix with single digits, so the indicator keys never match them.
-        Dim suf02 As String
+        Dim sufixo As String
         'remove o prefixo pra ver se coloca o campo nulo 
 
         If KeyDecl.Length > 6 Then
-            suf02 = KeyDecl.ToUpper.Substring(KeyDecl.Length - 2, 2)
+            sufixo = KeyDecl.ToUpper.Substring(KeyDecl.Length - 2, 2)
         Else
-            suf02 = KeyDecl.ToUpper.Substring(KeyDecl.Length - 1, 1)
+            sufixo = KeyDecl.ToUpper.Substring(KeyDecl.Length - 1, 1)
         End If
 
-        Dim desc, keydeclr2 As String
-        desc = KeyDecl.ToUpper
-        ' keydeclr2 is the first five characters, so one entry in the zero rules covers a whole
+        Dim chave, prefixo5 As String
+        chave = KeyDecl.ToUpper
+        ' prefixo5 is the first five characters, so one entry in the zero rules covers a whole
         ' row of columns. For example "A02071" through "A02074" all give "A0207".
-        keydeclr2 = desc.Substring(0, 5)
+        prefixo5 = chave.Substring(0, 5)
 
         ' The empty Then branch drops the key: nothing is written and no note flag is raised. And
         ' binds tighter than Or, so this branch applies only to six-character codes when Q01ano is
@@ -43,8 +43,8 @@ Partial Public Class GetDadosIES
         ' five-character codes A0148 to A0152 for the same years. Both checks run before the zero
         ' filter and the note flags, so a positive amount on a dropped code does not raise a note
         ' indicator either.
-        If (pref02 = "A01" And (suf02 = "3" Or suf02 = "4") Or pref02 = "A02" And suf02 = "4" Or pref02 = "A14" And suf02 = "2" And Not pref02_b = "A148" And Not pref02_b = "A149" Or desc >= "A02771" And desc <= "A03372" And suf02 = "2") And KeyDecl.Length = 6 And m_IES.Rosto.Q01ano > "2006" Then
-        ElseIf m_IES.Rosto.Q01ano > "2006" And KeyDecl.Length = 5 And (desc = "A0148" Or desc = "A0149" Or desc = "A0150" Or desc = "A0151" Or desc = "A0152") Then
+        If (prefixo3 = "A01" And (sufixo = "3" Or sufixo = "4") Or prefixo3 = "A02" And sufixo = "4" Or prefixo3 = "A14" And sufixo = "2" And Not prefixo4 = "A148" And Not prefixo4 = "A149" Or chave >= "A02771" And chave <= "A03372" And sufixo = "2") And KeyDecl.Length = 6 And m_IES.Rosto.Q01ano > "2006" Then
+        ElseIf m_IES.Rosto.Q01ano > "2006" And KeyDecl.Length = 5 And (chave = "A0148" Or chave = "A0149" Or chave = "A0150" Or chave = "A0151" Or chave = "A0152") Then
         Else
             ' Most zero amounts are dropped here, and the member and its Specified flag stay as
             ' they were. The cases below list the exceptions, where a zero is kept and written
@@ -52,7 +52,7 @@ Partial Public Class GetDadosIES
             If Valor = 0 Then
                 ' Matching is on the five-character prefix, not the full key. So "A0207" keeps
                 ' zeros for A02071 to A02074, and "A1466" keeps them for A14661 and A14662.
-                Select Case keydeclr2
+                Select Case prefixo5
                     Case "A0207", "A0212", "A0227", "A0234", "A0246", "A0258", "A0265", "A0276"
                         ' Leaves Valor at zero so control falls through. The zero is then still
                         ' written and marked specified for these A02 rows.
@@ -70,17 +70,17 @@ Partial Public Class GetDadosIES
                         ' text. So "A02013" with a zero is written, while "A02011" with a zero
                         ' reaches the Exit below. Column-4 A02 codes never get this far when
                         ' Q01ano is above 2006, because the year filter has already dropped them.
-                        If keydeclr2 >= "A0201" And keydeclr2 <= "A0276" And suf02 = "3" Then
+                        If prefixo5 >= "A0201" And prefixo5 <= "A0276" And sufixo = "3" Then
                             Valor = Valor
-                        ElseIf pref02 = "A05" Then
+                        ElseIf prefixo3 = "A05" Then
                             ' Every A05 zero is kept except those in the A0569x, A0577x and A0589x
                             ' rows. The kept ones include the indicator keys A0540N40 to A0546N46,
                             ' which therefore reach the Select with a zero.
-                            If keydeclr2 = "A0577" Or keydeclr2 = "A0589" Or keydeclr2 = "A0569" Then
+                            If prefixo5 = "A0577" Or prefixo5 = "A0589" Or prefixo5 = "A0569" Then
                                 ' Returns the default False without touching m_AnexoA.
                                 Exit Function
                             End If
-                        ElseIf Not (keydeclr2 >= "A1467" And keydeclr2 <= "A1492") Then
+                        ElseIf Not (prefixo5 >= "A1467" And prefixo5 <= "A1492") Then
                             ' Any other zero outside A1467x to A1492x stops here. For example
                             ' "A01011", "A0601", "A14291" and "A14931" with a zero write nothing,
                             ' while zeros from A14671 to A14929 go on and are written.
@@ -94,42 +94,42 @@ Partial Public Class GetDadosIES
             ' most one branch fires. Flags are only set to True here and never cleared, so the
             ' order of lines within a range does not matter. Note 10 covers A14671 to A14929 only;
             ' A14931 to A15054 fill note 10 members below without raising this flag.
-            If desc >= "A14671" And desc <= "A14929" Then
+            If chave >= "A14671" And chave <= "A14929" Then
                 ' Only strictly positive amounts raise the flag; zero and negative amounts leave
                 ' it as it was.
                 If Valor > 0 Then
                     m_AnexoA.Q050510Nota10indicador = True
                     m_AnexoA.Q050510Nota10indicadorSpecified = True
                 End If
-            ElseIf desc >= "A14291" And desc <= "A14472" Then
+            ElseIf chave >= "A14291" And chave <= "A14472" Then
                 ' A later call with A0545N45 and a zero amount sets this same flag back to False.
                 If Valor > 0 Then
                     m_AnexoA.Q050545Nota45indicador = True
                     m_AnexoA.Q050545Nota45indicadorSpecified = True
                 End If
-            ElseIf desc >= "A14481" And desc <= "A14662" Then
+            ElseIf chave >= "A14481" And chave <= "A14662" Then
                 If Valor > 0 Then
                     m_AnexoA.Q050546Nota46indicador = True
                     m_AnexoA.Q050546Nota46indicadorSpecified = True
                 End If
-            ElseIf desc >= "A05671" And desc <= "A05894" Then
+            ElseIf chave >= "A05671" And chave <= "A05894" Then
                 ' A later call with A0540N40 and a zero amount sets this same flag back to False.
                 If Valor > 0 Then
                     m_AnexoA.Q050540Nota40indicador = True
                     m_AnexoA.Q050540Nota40indicadorSpecified = True
                 End If
-            ElseIf desc >= "A05901" And desc <= "A05942" Then
+            ElseIf chave >= "A05901" And chave <= "A05942" Then
                 If Valor > 0 Then
                     m_AnexoA.Q050541Nota41indicador = True
                     m_AnexoA.Q050541Nota41indicadorSpecified = True
                 End If
-            ElseIf desc >= "A05951" And desc <= "A05983" Then
+            ElseIf chave >= "A05951" And chave <= "A05983" Then
                 ' A later call with A0542N42 and a zero amount sets this same flag back to False.
                 If Valor > 0 Then
                     m_AnexoA.Q050542Nota42indicador = True
                     m_AnexoA.Q050542Nota42indicadorSpecified = True
                 End If
-            ElseIf (desc = "A0599" Or desc = "A1401" Or desc = "A1402" Or desc = "A1403" Or desc = "A1404") AndAlso Valor > 0 Then
+            ElseIf (chave = "A0599" Or chave = "A1401" Or chave = "A1402" Or chave = "A1403" Or chave = "A1404") AndAlso Valor > 0 Then
                 m_AnexoA.Q050543Nota43indicador = True
                 m_AnexoA.Q050543Nota43indicadorSpecified = True
             End If

@@ -109,7 +109,7 @@ Partial Public Class GetDadosIES
         Dim szSQL As String = "SELECT * FROM IESDA  WHERE CodIES = @CodIES"
         Dim Rd As SqlDataReader = Nothing
         Dim Cmd As SqlCommand = Me.m_Conn.CreateCommand()
-        Dim i As Integer = 0
+        Dim nLinhas As Integer = 0
         Try
             ' Starts as False so every failure path returns False; it becomes True only after the
             ' cover page is filled, and a failing UPDATE resets it in the Catch.
@@ -187,10 +187,10 @@ Partial Public Class GetDadosIES
                     .CommandText = szSQL
                     ' The affected-row count becomes the operation total, so it counts only rows
                     ' whose annex is P, L, O or A.
-                    i = .ExecuteNonQuery()
+                    nLinhas = .ExecuteNonQuery()
                 End With
 
-                Me.m_MaxOperacoes += i
+                Me.m_MaxOperacoes += nLinhas
 
                 ' Leaves the Try block; the reader cleanup below still runs.
                 Exit Try
