@@ -204,19 +204,19 @@ Partial Public Class GetDadosIES
                 Select Case nNorma
                     Case 1
                         m_AnexoASNC.id = "NCRF"
-                        m_AnexoASNC.Q02Aopcao = CSByte("2")
+                        m_AnexoASNC.Q02Aopcao = 2
                         m_AnexoASNC.Q02AopcaoSpecified = True
                     Case 2
                         m_AnexoASNC.id = "NCRF-PE"
-                        m_AnexoASNC.Q02Aopcao = CSByte("3")
+                        m_AnexoASNC.Q02Aopcao = 3
                         m_AnexoASNC.Q02AopcaoSpecified = True
                     Case 3
                         m_AnexoASNC.id = "NC-ME"
-                        m_AnexoASNC.Q02Aopcao = CSByte("4")
+                        m_AnexoASNC.Q02Aopcao = 4
                         m_AnexoASNC.Q02AopcaoSpecified = True
                     Case Else
                         m_AnexoASNC.id = "NIC"
-                        m_AnexoASNC.Q02Aopcao = CSByte("1")
+                        m_AnexoASNC.Q02Aopcao = 1
                         m_AnexoASNC.Q02AopcaoSpecified = True
                 End Select
                 ' The three activity-code slots are reset here, so PreencherQ0530 counts only

@@ -138,7 +138,7 @@ Partial Public Class GetDadosIES
                         .Q011fim = CVTextoData("" & Rd.GetValue(Rd.GetOrdinal("DtFimIES")))
                         .Q011fimSpecified = True
                         .Q02codSFSpecified = True
-                        .Q02codSF = CShort(CStr("" & Rd.GetValue(Rd.GetOrdinal("RepFinIES"))))
+                        .Q02codSF = CShort("" & Rd.GetValue(Rd.GetOrdinal("RepFinIES")))
                         .Q03nif = ("" & Rd.GetValue(Rd.GetOrdinal("NifEmpIES"))).Replace(" ", "")
 
                         .Q041 = "" & Rd.GetValue(Rd.GetOrdinal("CAEEmpIES"))
