@@ -353,8 +353,6 @@ Partial Public Class GetDadosIES
     End Function
 
     Private Function PutTextoASNC(ByVal KeyDecl As String, ByVal Valor As String) As Boolean
-        Dim bResultado As Boolean
-
         With m_AnexoASNC
             ' Keys are matched without regard to case. Keys that are not listed are ignored.
             Select Case KeyDecl.ToUpper()
@@ -431,7 +429,7 @@ Partial Public Class GetDadosIES
             End Select
         End With
 
-        Return bResultado
+        Return False
     End Function
 
     ' The members PutValorASNC can fill, by field code, each with its Specified flag (Nothing if it
